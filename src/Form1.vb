@@ -48,6 +48,9 @@ Public Class Form1
     Private Function ReadReg(ByVal regRoot As String, ByVal regPath As String, ByVal regName As String) As Object
         ' CreateSubKey opens the key, or creates an empty one if it is missing, so a read can
         ' leave a new key behind. GetValue returns Nothing when the value is absent.
+        ' CreateSubKey takes the path without the backslashes around it, so that it opens the
+        ' same key that SetValue writes in WriteReg.
+        regPath = regPath.Trim("\"c)
         Select Case regRoot
             Case "HKLM"
                 Return Registry.LocalMachine.CreateSubKey(regPath).GetValue(regName)
@@ -343,7 +346,8 @@ Public Class Form1
         If DeviceName <> "SPH-M4650" And DeviceName <> "SPH-M4655" Then
             MsgBox("이 프로그램은 SPH-M465X 모델만 지원합니다.", MsgBoxStyle.Critical)
             ModelOK = False
-            Me.Close()
+            ' Closes once Load has returned; closing inside Load breaks the window being shown.
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
         End If
     End Sub
 
