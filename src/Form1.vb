@@ -142,8 +142,9 @@ Public Class Form1
             Case "SOS"
                 ' The List value replaces the whole working array, so its length now follows the
                 ' registry. The loop below needs at least 11 entries. Entries alternate name then
-                ' number, so item k has its name at 2k and its number at 2k+1.
-                astrSOS = CType(ReadReg("HKLM", RegSOS, "List"), String())
+                ' number, so item k has its name at 2k and its number at 2k+1. It is a copy, so
+                ' that edits reach the registry only through OK.
+                astrSOS = CType(ReadReg("HKLM", RegSOS, "List"), String()).Clone()
                 cmbName.Items.Clear()
                 For i As Integer = 0 To 10 Step 2
                     ' i / 2 is floating division, but i is always even, so CStr gives "1." through
