@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports System.Runtime.ExceptionServices
-Imports System.Threading
-
 ''' <summary>
 ''' Drives the real Form1 as Main does: Application.Run on a thread of its own, over the registry
 ''' that MONO_REGISTRY_PATH and HOME point at. Its questions are answered from Answers; the texts
