@@ -47,17 +47,24 @@ Public Class Form1
     ' 레지스트리 읽기
     Private Function ReadReg(ByVal regRoot As String, ByVal regPath As String, ByVal regName As String) As Object
         ' CreateSubKey opens the key, or creates an empty one if it is missing, so a read can
-        ' leave a new key behind. GetValue returns Nothing when the value is absent.
+        ' leave a new key behind. GetValue returns Nothing when the value is absent. The key is
+        ' closed again after the read.
         ' CreateSubKey takes the path without the backslashes around it, so that it opens the
         ' same key that SetValue writes in WriteReg.
         regPath = regPath.Trim("\"c)
         Select Case regRoot
             Case "HKLM"
-                Return Registry.LocalMachine.CreateSubKey(regPath).GetValue(regName)
+                Using regKey As RegistryKey = Registry.LocalMachine.CreateSubKey(regPath)
+                    Return regKey.GetValue(regName)
+                End Using
             Case "HKCU"
-                Return Registry.CurrentUser.CreateSubKey(regPath).GetValue(regName)
+                Using regKey As RegistryKey = Registry.CurrentUser.CreateSubKey(regPath)
+                    Return regKey.GetValue(regName)
+                End Using
             Case "HKCR"
-                Return Registry.ClassesRoot.CreateSubKey(regPath).GetValue(regName)
+                Using regKey As RegistryKey = Registry.ClassesRoot.CreateSubKey(regPath)
+                    Return regKey.GetValue(regName)
+                End Using
         End Select
         ' Only reached for a root other than HKLM, HKCU or HKCR.
         Return "??"
