@@ -178,10 +178,10 @@ Public Class Form1
             Case "SOFTKEY"
                 ' Key 112 holds the left soft key and 113 the right one. Array slots are 0 left
                 ' path, 1 left name, 2 right path, 3 right name.
-                astrSoftKey(0) = ReadReg("HKCU", "\Software\Microsoft\Today\Keys\112\", "Open")
-                astrSoftKey(1) = ReadReg("HKCU", "\Software\Microsoft\Today\Keys\112\", "Default")
-                astrSoftKey(2) = ReadReg("HKCU", "\Software\Microsoft\Today\Keys\113\", "Open")
-                astrSoftKey(3) = ReadReg("HKCU", "\Software\Microsoft\Today\Keys\113\", "Default")
+                astrSoftKey(0) = ReadReg("HKCU", RegSoftKey + "112\", "Open")
+                astrSoftKey(1) = ReadReg("HKCU", RegSoftKey + "112\", "Default")
+                astrSoftKey(2) = ReadReg("HKCU", RegSoftKey + "113\", "Open")
+                astrSoftKey(3) = ReadReg("HKCU", RegSoftKey + "113\", "Default")
                 ' 따옴표 제거
                 astrSoftKey(0) = Replace(astrSoftKey(0), """", "")
                 astrSoftKey(2) = Replace(astrSoftKey(2), """", "")
