@@ -478,24 +478,24 @@ Public Class Form1
 
     ' 삭제
     Private Sub btnSOSDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSOSDel.Click
-        Dim tmpName As Integer
+        Dim tmpIndex As Integer
         If MsgBox("선택한 항목을 지우시겠습니까?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
             astrSOS((cmbName.SelectedIndex + 1) * 2 - 2) = "<미등록>"
             astrSOS((cmbName.SelectedIndex + 1) * 2 - 1) = " "
             ' Items.Clear resets the selection, so the index is saved first and restored after the
             ' list is rebuilt.
-            tmpName = cmbName.SelectedIndex
+            tmpIndex = cmbName.SelectedIndex
             cmbName.Items.Clear()
             For i As Integer = 0 To 10 Step 2
                 cmbName.Items.Add(CStr(i / 2 + 1) + ". " + astrSOS(i))
             Next
-            cmbName.SelectedIndex = tmpName
+            cmbName.SelectedIndex = tmpIndex
         End If
     End Sub
 
     ' 적용
     Private Sub btnSOSAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSOSAdd.Click
-        Dim tmpName As Integer
+        Dim tmpIndex As Integer
         If txtName.Text = "" Or txtNum.Text = "" Then
             MsgBox("빈 칸을 모두 채워주세요.", MsgBoxStyle.Critical)
             Exit Sub
@@ -511,12 +511,12 @@ Public Class Form1
         ' Only the in-memory copy changes. Nothing reaches the registry until OK.
         astrSOS((cmbName.SelectedIndex + 1) * 2 - 2) = txtName.Text
         astrSOS((cmbName.SelectedIndex + 1) * 2 - 1) = txtNum.Text
-        tmpName = cmbName.SelectedIndex
+        tmpIndex = cmbName.SelectedIndex
         cmbName.Items.Clear()
         For i As Integer = 0 To 10 Step 2
             cmbName.Items.Add(CStr(i / 2 + 1) + ". " + astrSOS(i))
         Next
-        cmbName.SelectedIndex = tmpName
+        cmbName.SelectedIndex = tmpIndex
     End Sub
 
     ' 확인
