@@ -74,8 +74,7 @@ Public Class Form1
     Private Function GetDeviceName() As String
         ' If OrigName is missing this is Nothing. VB string comparison treats that as "", so the
         ' model check in Form1_Load fails and the form closes.
-        Dim tmpName As String = ReadReg("HKLM", "\Ident\", "OrigName")
-        GetDeviceName = tmpName
+        Return ReadReg("HKLM", "\Ident\", "OrigName")
     End Function
 
 #End Region
@@ -262,16 +261,14 @@ Public Class Form1
     ' 스크롤바 드래그
     Private Sub picScroll_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picScroll.MouseMove
         If e.Button = MouseButtons.Left And bScrolling Then
-            Dim tmpMove As Integer = tmpY - e.Y
-            MovePanel(tmpMove)
+            MovePanel(tmpY - e.Y)
         End If
     End Sub
 
     ' 스크롤바 놓으면
     Private Sub picScroll_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles picScroll.MouseUp
         If e.Button = MouseButtons.Left Then
-            Dim tmpMove As Integer = tmpY - e.Y
-            MovePanel(tmpMove)
+            MovePanel(tmpY - e.Y)
             bScrolling = False
         End If
     End Sub
